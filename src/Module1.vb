@@ -24,7 +24,7 @@ Module Module1
     Public Function distCalculator(ByVal TypVolt As Double, _
                                    ByVal intLimitVolt As Double, _
                                    ByVal Power As Double, _
-                                   ByVal AmbgdblTemperature As Double, _
+                                   ByVal AmbTemperature As Double, _
                                    ByVal WireDiameter As Double, _
                                    ByVal junctionBox As Double) As Double
 
@@ -35,7 +35,7 @@ Module Module1
         '
         ' Compute Cable Resistance
         ' 
-        Res = (6.558528608527084e-14 * ((393 * AmbgdblTemperature) + 92140)) / (Pow(WireDiameter * 0.001, 2))
+        Res = (6.558528608527084e-14 * ((393 * AmbTemperature) + 92140)) / (Pow(WireDiameter * 0.001, 2))
         Res = Res * 1.02 * (1 + (0.1 * WireDiameter / 10))
 
         '

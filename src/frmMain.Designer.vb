@@ -24,19 +24,19 @@ Partial Public Class frmMain
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.MenuItem
     Friend WithEvents cboMuxProd As System.Windows.Forms.ComboBox
-    Friend WithEvents txtgdblCmrPwr As System.Windows.Forms.TextBox
-    Friend WithEvents txtgdblCmrVlt As System.Windows.Forms.TextBox
+    Friend WithEvents txtCmrPwr As System.Windows.Forms.TextBox
+    Friend WithEvents txtCmrVlt As System.Windows.Forms.TextBox
     Friend WithEvents rdoCmrTlrRng As System.Windows.Forms.RadioButton
     Friend WithEvents rdoCmrTlrPer As System.Windows.Forms.RadioButton
     Friend WithEvents txtCmrTlrMax As System.Windows.Forms.TextBox
     Friend WithEvents txtCmrTlrMin As System.Windows.Forms.TextBox
     Friend WithEvents txtCmrTlrPer As System.Windows.Forms.TextBox
     Friend WithEvents txtCblGauge As System.Windows.Forms.TextBox
-    Friend WithEvents cbogdblCblType As System.Windows.Forms.ComboBox
-    Friend WithEvents txtgdblTemp As System.Windows.Forms.TextBox
+    Friend WithEvents cboCblType As System.Windows.Forms.ComboBox
+    Friend WithEvents txtTemp As System.Windows.Forms.TextBox
     Friend WithEvents grbDistRes As System.Windows.Forms.GroupBox
     Friend WithEvents cmdGo As System.Windows.Forms.Button
-    Friend WithEvents rdogdblCblType As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoCblType As System.Windows.Forms.RadioButton
     Friend WithEvents rdoCblGauge As System.Windows.Forms.RadioButton
     Friend WithEvents txtCrossCon As System.Windows.Forms.TextBox
     Friend WithEvents picMuxMain As System.Windows.Forms.PictureBox
@@ -63,7 +63,7 @@ Partial Public Class frmMain
     Friend WithEvents lblFeet1 As System.Windows.Forms.Label
     Friend WithEvents lblDistRes As System.Windows.Forms.Label
     Friend WithEvents lblCelsius As System.Windows.Forms.Label
-    Friend WithEvents lblgdblTemp As System.Windows.Forms.Label
+    Friend WithEvents lblTemp As System.Windows.Forms.Label
     Friend WithEvents lblAwg As System.Windows.Forms.Label
     Friend WithEvents lblCable As System.Windows.Forms.Label
     Friend WithEvents lblPer As System.Windows.Forms.Label
@@ -103,7 +103,7 @@ Partial Public Class frmMain
         Me.txtCrossCon = New System.Windows.Forms.TextBox()
         Me.lblCrossCon = New System.Windows.Forms.Label()
         Me.rdoCblGauge = New System.Windows.Forms.RadioButton()
-        Me.rdogdblCblType = New System.Windows.Forms.RadioButton()
+        Me.rdoCblType = New System.Windows.Forms.RadioButton()
         Me.cmdGo = New System.Windows.Forms.Button()
         Me.grbDistRes = New System.Windows.Forms.GroupBox()
         Me.lblMinResMt = New System.Windows.Forms.Label()
@@ -120,12 +120,12 @@ Partial Public Class frmMain
         Me.lblMaxResFt = New System.Windows.Forms.Label()
         Me.lblDistRes = New System.Windows.Forms.Label()
         Me.lblCelsius = New System.Windows.Forms.Label()
-        Me.txtgdblTemp = New System.Windows.Forms.TextBox()
-        Me.lblgdblTemp = New System.Windows.Forms.Label()
+        Me.txtTemp = New System.Windows.Forms.TextBox()
+        Me.lblTemp = New System.Windows.Forms.Label()
         Me.lblAwg = New System.Windows.Forms.Label()
         Me.txtCblGauge = New System.Windows.Forms.TextBox()
         Me.lblCable = New System.Windows.Forms.Label()
-        Me.cbogdblCblType = New System.Windows.Forms.ComboBox()
+        Me.cboCblType = New System.Windows.Forms.ComboBox()
         Me.lblPer = New System.Windows.Forms.Label()
         Me.txtCmrTlrPer = New System.Windows.Forms.TextBox()
         Me.lblMax3 = New System.Windows.Forms.Label()
@@ -137,10 +137,10 @@ Partial Public Class frmMain
         Me.rdoCmrTlrPer = New System.Windows.Forms.RadioButton()
         Me.lblCamTol = New System.Windows.Forms.Label()
         Me.rdoCmrTlrRng = New System.Windows.Forms.RadioButton()
-        Me.txtgdblCmrVlt = New System.Windows.Forms.TextBox()
+        Me.txtCmrVlt = New System.Windows.Forms.TextBox()
         Me.lblCamVolt = New System.Windows.Forms.Label()
         Me.lblWatt = New System.Windows.Forms.Label()
-        Me.txtgdblCmrPwr = New System.Windows.Forms.TextBox()
+        Me.txtCmrPwr = New System.Windows.Forms.TextBox()
         Me.lblCamPwr = New System.Windows.Forms.Label()
         Me.lblVolt3 = New System.Windows.Forms.Label()
         Me.txtVltPwrSrc = New System.Windows.Forms.TextBox()
@@ -177,16 +177,16 @@ Partial Public Class frmMain
         Me.tbpPower.Controls.Add(Me.txtCrossCon)
         Me.tbpPower.Controls.Add(Me.lblCrossCon)
         Me.tbpPower.Controls.Add(Me.rdoCblGauge)
-        Me.tbpPower.Controls.Add(Me.rdogdblCblType)
+        Me.tbpPower.Controls.Add(Me.rdoCblType)
         Me.tbpPower.Controls.Add(Me.cmdGo)
         Me.tbpPower.Controls.Add(Me.grbDistRes)
         Me.tbpPower.Controls.Add(Me.lblCelsius)
-        Me.tbpPower.Controls.Add(Me.txtgdblTemp)
-        Me.tbpPower.Controls.Add(Me.lblgdblTemp)
+        Me.tbpPower.Controls.Add(Me.txtTemp)
+        Me.tbpPower.Controls.Add(Me.lblTemp)
         Me.tbpPower.Controls.Add(Me.lblAwg)
         Me.tbpPower.Controls.Add(Me.txtCblGauge)
         Me.tbpPower.Controls.Add(Me.lblCable)
-        Me.tbpPower.Controls.Add(Me.cbogdblCblType)
+        Me.tbpPower.Controls.Add(Me.cboCblType)
         Me.tbpPower.Controls.Add(Me.lblPer)
         Me.tbpPower.Controls.Add(Me.txtCmrTlrPer)
         Me.tbpPower.Controls.Add(Me.lblMax3)
@@ -198,10 +198,10 @@ Partial Public Class frmMain
         Me.tbpPower.Controls.Add(Me.rdoCmrTlrPer)
         Me.tbpPower.Controls.Add(Me.lblCamTol)
         Me.tbpPower.Controls.Add(Me.rdoCmrTlrRng)
-        Me.tbpPower.Controls.Add(Me.txtgdblCmrVlt)
+        Me.tbpPower.Controls.Add(Me.txtCmrVlt)
         Me.tbpPower.Controls.Add(Me.lblCamVolt)
         Me.tbpPower.Controls.Add(Me.lblWatt)
-        Me.tbpPower.Controls.Add(Me.txtgdblCmrPwr)
+        Me.tbpPower.Controls.Add(Me.txtCmrPwr)
         Me.tbpPower.Controls.Add(Me.lblCamPwr)
         Me.tbpPower.Controls.Add(Me.lblVolt3)
         Me.tbpPower.Controls.Add(Me.txtVltPwrSrc)
@@ -360,15 +360,15 @@ Partial Public Class frmMain
         Me.rdoCblGauge.TabIndex = 13
         Me.rdoCblGauge.Text = "Gauge"
         '
-        'rdogdblCblType
+        'rdoCblType
         '
-        Me.rdogdblCblType.AutoCheck = False
-        Me.rdogdblCblType.Checked = True
-        Me.rdogdblCblType.Location = New System.Drawing.Point(64, 224)
-        Me.rdogdblCblType.Name = "rdogdblCblType"
-        Me.rdogdblCblType.Size = New System.Drawing.Size(104, 24)
-        Me.rdogdblCblType.TabIndex = 11
-        Me.rdogdblCblType.Text = "Type"
+        Me.rdoCblType.AutoCheck = False
+        Me.rdoCblType.Checked = True
+        Me.rdoCblType.Location = New System.Drawing.Point(64, 224)
+        Me.rdoCblType.Name = "rdoCblType"
+        Me.rdoCblType.Size = New System.Drawing.Size(104, 24)
+        Me.rdoCblType.TabIndex = 11
+        Me.rdoCblType.Text = "Type"
         '
         'cmdGo
         '
@@ -530,23 +530,23 @@ Partial Public Class frmMain
         Me.lblCelsius.Text = "Degrees Celsius"
         Me.lblCelsius.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'txtgdblTemp
+        'txtTemp
         '
-        Me.txtgdblTemp.Location = New System.Drawing.Point(176, 312)
-        Me.txtgdblTemp.Name = "txtgdblTemp"
-        Me.txtgdblTemp.Size = New System.Drawing.Size(72, 20)
-        Me.txtgdblTemp.TabIndex = 16
-        Me.txtgdblTemp.Text = "22.0"
-        Me.txtgdblTemp.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtTemp.Location = New System.Drawing.Point(176, 312)
+        Me.txtTemp.Name = "txtTemp"
+        Me.txtTemp.Size = New System.Drawing.Size(72, 20)
+        Me.txtTemp.TabIndex = 16
+        Me.txtTemp.Text = "22.0"
+        Me.txtTemp.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'lblgdblTemp
+        'lblTemp
         '
-        Me.lblgdblTemp.Location = New System.Drawing.Point(8, 312)
-        Me.lblgdblTemp.Name = "lblgdblTemp"
-        Me.lblgdblTemp.Size = New System.Drawing.Size(128, 23)
-        Me.lblgdblTemp.TabIndex = 29
-        Me.lblgdblTemp.Text = "Ambient Temperature"
-        Me.lblgdblTemp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblTemp.Location = New System.Drawing.Point(8, 312)
+        Me.lblTemp.Name = "lblTemp"
+        Me.lblTemp.Size = New System.Drawing.Size(128, 23)
+        Me.lblTemp.TabIndex = 29
+        Me.lblTemp.Text = "Ambient Temperature"
+        Me.lblTemp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lblAwg
         '
@@ -575,14 +575,14 @@ Partial Public Class frmMain
         Me.lblCable.Text = "Cable"
         Me.lblCable.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'cbogdblCblType
+        'cboCblType
         '
-        Me.cbogdblCblType.Items.AddRange(New Object() {"Category 3", "Category 5", "Category 6"})
-        Me.cbogdblCblType.Location = New System.Drawing.Point(176, 224)
-        Me.cbogdblCblType.Name = "cbogdblCblType"
-        Me.cbogdblCblType.Size = New System.Drawing.Size(128, 21)
-        Me.cbogdblCblType.TabIndex = 12
-        Me.cbogdblCblType.Text = "Category 5"
+        Me.cboCblType.Items.AddRange(New Object() {"Category 3", "Category 5", "Category 6"})
+        Me.cboCblType.Location = New System.Drawing.Point(176, 224)
+        Me.cboCblType.Name = "cboCblType"
+        Me.cboCblType.Size = New System.Drawing.Size(128, 21)
+        Me.cboCblType.TabIndex = 12
+        Me.cboCblType.Text = "Category 5"
         '
         'lblPer
         '
@@ -684,14 +684,14 @@ Partial Public Class frmMain
         Me.rdoCmrTlrRng.TabIndex = 6
         Me.rdoCmrTlrRng.Text = "Range"
         '
-        'txtgdblCmrVlt
+        'txtCmrVlt
         '
-        Me.txtgdblCmrVlt.Location = New System.Drawing.Point(176, 88)
-        Me.txtgdblCmrVlt.Name = "txtgdblCmrVlt"
-        Me.txtgdblCmrVlt.Size = New System.Drawing.Size(72, 20)
-        Me.txtgdblCmrVlt.TabIndex = 5
-        Me.txtgdblCmrVlt.Text = "24.0"
-        Me.txtgdblCmrVlt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtCmrVlt.Location = New System.Drawing.Point(176, 88)
+        Me.txtCmrVlt.Name = "txtCmrVlt"
+        Me.txtCmrVlt.Size = New System.Drawing.Size(72, 20)
+        Me.txtCmrVlt.TabIndex = 5
+        Me.txtCmrVlt.Text = "24.0"
+        Me.txtCmrVlt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'lblCamVolt
         '
@@ -711,14 +711,14 @@ Partial Public Class frmMain
         Me.lblWatt.Text = "Watts (rms)"
         Me.lblWatt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'txtgdblCmrPwr
+        'txtCmrPwr
         '
-        Me.txtgdblCmrPwr.Location = New System.Drawing.Point(176, 64)
-        Me.txtgdblCmrPwr.Name = "txtgdblCmrPwr"
-        Me.txtgdblCmrPwr.Size = New System.Drawing.Size(72, 20)
-        Me.txtgdblCmrPwr.TabIndex = 4
-        Me.txtgdblCmrPwr.Text = "5.0"
-        Me.txtgdblCmrPwr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtCmrPwr.Location = New System.Drawing.Point(176, 64)
+        Me.txtCmrPwr.Name = "txtCmrPwr"
+        Me.txtCmrPwr.Size = New System.Drawing.Size(72, 20)
+        Me.txtCmrPwr.TabIndex = 4
+        Me.txtCmrPwr.Text = "5.0"
+        Me.txtCmrPwr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'lblCamPwr
         '

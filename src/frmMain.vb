@@ -50,10 +50,10 @@ Partial Public Class frmMain
 
     Private Sub rdoCblGauge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoCblGauge.Click
         txtCblGauge.Enabled = True
-        cbogdblCblType.Enabled = False
+        cboCblType.Enabled = False
         ' AutoCheck is off here too, so both buttons of the pair are set by hand.
         rdoCblGauge.Checked = True
-        rdogdblCblType.Checked = False
+        rdoCblType.Checked = False
         gboolSelCableType = False
     End Sub
 
@@ -66,11 +66,11 @@ Partial Public Class frmMain
         gboolSelVolts = True
     End Sub
 
-    Private Sub rdogdblCblType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdogdblCblType.Click
+    Private Sub rdoCblType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoCblType.Click
         txtCblGauge.Enabled = False
-        cbogdblCblType.Enabled = True
+        cboCblType.Enabled = True
         rdoCblGauge.Checked = False
-        rdogdblCblType.Checked = True
+        rdoCblType.Checked = True
         gboolSelCableType = True
     End Sub
 
@@ -89,16 +89,16 @@ Partial Public Class frmMain
             MsgBox(txtVltPwrSrc.Text & " is not an number")
         End If
 
-        If IsNumeric(txtgdblCmrPwr.Text) Then
-            gdblCmrPwr = CDbl(txtgdblCmrPwr.Text)
+        If IsNumeric(txtCmrPwr.Text) Then
+            gdblCmrPwr = CDbl(txtCmrPwr.Text)
         Else
-            MsgBox(txtgdblCmrPwr.Text & " is not an number")
+            MsgBox(txtCmrPwr.Text & " is not an number")
         End If
 
-        If IsNumeric(txtgdblCmrVlt.Text) Then
-            gdblCmrVlt = CDbl(txtgdblCmrVlt.Text)
+        If IsNumeric(txtCmrVlt.Text) Then
+            gdblCmrVlt = CDbl(txtCmrVlt.Text)
         Else
-            MsgBox(txtgdblCmrVlt.Text & " is not an number")
+            MsgBox(txtCmrVlt.Text & " is not an number")
         End If
 
         If IsNumeric(txtCmrTlrMin.Text) Then
@@ -137,10 +137,10 @@ Partial Public Class frmMain
             MsgBox(txtCrossCon.Text & " is not an number")
         End If
 
-        If IsNumeric(txtgdblTemp.Text) Then
-            gdblTemp = CDbl(txtgdblTemp.Text)
+        If IsNumeric(txtTemp.Text) Then
+            gdblTemp = CDbl(txtTemp.Text)
         Else
-            MsgBox(txtgdblTemp.Text & " is not an number")
+            MsgBox(txtTemp.Text & " is not an number")
         End If
 
 

@@ -33,7 +33,7 @@ Public Class frmMainTests
             frm.txtVltPwrSrc.Text = "28"
             Assert.Equal("324.96 / 99.05, 1063.50 / 324.15", Go(frm))
             frm.txtCrossCon.Text = "2"
-            frm.txtgdblTemp.Text = "40"
+            frm.txtTemp.Text = "40"
             Assert.Equal("249.78 / 76.13, 817.46 / 249.16", Go(frm))
         End Using
     End Sub
@@ -73,14 +73,14 @@ Public Class frmMainTests
         Using frm As frmMain = ShowMain()
             frm.txtVltPwrSrc.Text = "28"
             frm.rdoCblGauge.PerformClick()
-            Assert.True(frm.txtCblGauge.Enabled And Not frm.cbogdblCblType.Enabled)
+            Assert.True(frm.txtCblGauge.Enabled And Not frm.cboCblType.Enabled)
             frm.txtCblGauge.Text = "20"
             Assert.Equal("819.14 / 249.67, 2680.81 / 817.11", Go(frm))
 
             ' Any category counts as 24 AWG.
-            frm.rdogdblCblType.PerformClick()
-            Assert.True(frm.cbogdblCblType.Enabled And Not frm.txtCblGauge.Enabled)
-            frm.cbogdblCblType.SelectedIndex = 0
+            frm.rdoCblType.PerformClick()
+            Assert.True(frm.cboCblType.Enabled And Not frm.txtCblGauge.Enabled)
+            frm.cboCblType.SelectedIndex = 0
             Assert.Equal("324.96 / 99.05, 1063.50 / 324.15", Go(frm))
         End Using
     End Sub
