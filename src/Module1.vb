@@ -22,7 +22,7 @@ Module Module1
 
 
     Public Function distCalculator(ByVal TypVolt As Double, _
-                                   ByVal intLimitVolt As Double, _
+                                   ByVal LimitVolt As Double, _
                                    ByVal Power As Double, _
                                    ByVal AmbTemperature As Double, _
                                    ByVal WireDiameter As Double, _
@@ -48,7 +48,7 @@ Module Module1
         '
         ' Compute Distance
         '
-        deno = (TypVolt - intLimitVolt) / (Power / intLimitVolt)
+        deno = (TypVolt - LimitVolt) / (Power / LimitVolt)
         distCalculator = deno / Res
 
     End Function
@@ -59,19 +59,19 @@ Module Module1
     ' When in SelVolts = True mode
     '   range values are used without calculation
     '
-    Public Function DistInch(ByVal gstrMode As String) As Object
+    Public Function DistFeet(ByVal strMode As String) As Object
 
-        ' Now calculate the distance in inches
+        ' Now calculate the distance in feet
         Dim Min As Boolean = True
-        Dim DistCalcInch As Object
+        Dim DistCalcFeet As Object
         Dim Mode As String
-        Dim media As Integer
-        Dim resisitivity As Double
+        Dim Gauge As Integer
+        Dim WireDiameter As Double
 
         Dim Voltages As Double
 
         If (gboolSelVolts = True) Then
-            Mode = UCase(gstrMode)
+            Mode = UCase(strMode)
             Select Case (Mode)
                 Case "MIN"
                     ' A higher camera voltage leaves less drop for the cable, so MIN distance
@@ -81,7 +81,7 @@ Module Module1
                     Voltages = gdblCmrRngMin
             End Select
         Else
-            Mode = UCase(gstrMode)
+            Mode = UCase(strMode)
             Select Case (Mode)
                 Case "MIN"
                     ' MIN raises the camera voltage by the tolerance fraction, MAX lowers it.
@@ -94,33 +94,33 @@ Module Module1
         ' Compute the wire diameter from the cable gage
         Select Case gboolSelCableType
             Case False
-                media = CInt(gdblCblGg)
+                Gauge = CInt(gdblCblGg)
             ' Min is True, so this matches a True cable type and fixes the gauge at 24.
             Case Min
-                media = 24
+                Gauge = 24
         End Select
         ' Standard AWG formula giving the wire diameter in mm, e.g. gauge 24 gives about 0.511 mm.
-        resisitivity = (0.127 * Pow(92, (36 - media) / 39))
+        WireDiameter = (0.127 * Pow(92, (36 - Gauge) / 39))
         ' Now call the distance calculator routine
-        DistCalcInch = distCalculator(gdblSrcPwr, Voltages, gdblCmrPwr, _
-             gdblTemp, resisitivity, gdblJnkBx)
+        DistCalcFeet = distCalculator(gdblSrcPwr, Voltages, gdblCmrPwr, _
+             gdblTemp, WireDiameter, gdblJnkBx)
         ' A supply at or below the camera voltage gives zero or negative, reported as 0.
-        If (DistCalcInch <= 0) Then
-            DistCalcInch = 0
+        If (DistCalcFeet <= 0) Then
+            DistCalcFeet = 0
         Else
             ' Powered baluns with 3 twisted pairs extend the distance by half
             Select Case (gstrProduct)
                 Case "500022 - CCTV Pass-Thru balun (2 Twisted Pairs)"
-                    DistCalcInch = CDbl(DistCalcInch)
+                    DistCalcFeet = CDbl(DistCalcFeet)
                 Case "500024 - CCTV Power-Thru balun (3 Twisted Pairs)"
-                    DistCalcInch = DistCalcInch * 1.5
+                    DistCalcFeet = DistCalcFeet * 1.5
                 Case "500029 - CCTV Power-Thru balun (3 Twisted Pairs)"
-                    DistCalcInch = DistCalcInch * 1.5
+                    DistCalcFeet = DistCalcFeet * 1.5
             End Select
 
         End If
 
-        DistInch = DistCalcInch
+        DistFeet = DistCalcFeet
 
     End Function
 

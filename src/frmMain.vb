@@ -162,11 +162,11 @@ Partial Public Class frmMain
 
     Private Sub EvalData()
 
-        lblMinResFt.Text = Format(DistInch("Min"), "0.00")
+        lblMinResFt.Text = Format(DistFeet("Min"), "0.00")
         ' Feet to metres at 0.3048 m per foot, e.g. 100.00 ft shows as 30.48 m.
-        lblMinResMt.Text = Format(CDbl(DistInch("Min")) * 0.3048, "0.00")
-        lblMaxResFt.Text = Format(DistInch("Max"), "0.00")
-        lblMaxResMt.Text = Format(CDbl(DistInch("Max")) * 0.3048, "0.00")
+        lblMinResMt.Text = Format(CDbl(DistFeet("Min")) * 0.3048, "0.00")
+        lblMaxResFt.Text = Format(DistFeet("Max"), "0.00")
+        lblMaxResMt.Text = Format(CDbl(DistFeet("Max")) * 0.3048, "0.00")
 
     End Sub
 
