@@ -28,8 +28,6 @@ Module Module1
                                    ByVal WireDiameter As Double, _
                                    ByVal junctionBox As Double) As Double
 
-        Dim deno As Double
-        Dim distwithjb As Double
         Dim Res As Double
 
         '
@@ -41,15 +39,13 @@ Module Module1
         '
         ' Add the junction box resistance
         '
-        distwithjb = 0.003 * junctionBox
         ' Each junction box adds a fixed 0.003 to the per-length resistance.
-        Res = Res + distwithjb
+        Res = Res + (0.003 * junctionBox)
 
         '
         ' Compute Distance
         '
-        deno = (TypVolt - LimitVolt) / (Power / LimitVolt)
-        distCalculator = deno / Res
+        distCalculator = ((TypVolt - LimitVolt) / (Power / LimitVolt)) / Res
 
     End Function
 
@@ -62,17 +58,14 @@ Module Module1
     Public Function DistFeet(ByVal strMode As String) As Object
 
         ' Now calculate the distance in feet
-        Dim Min As Boolean = True
         Dim DistCalcFeet As Object
-        Dim Mode As String
         Dim Gauge As Integer
         Dim WireDiameter As Double
 
         Dim Voltages As Double
 
         If (gboolSelVolts = True) Then
-            Mode = UCase(strMode)
-            Select Case (Mode)
+            Select Case UCase(strMode)
                 Case "MIN"
                     ' A higher camera voltage leaves less drop for the cable, so MIN distance
                     ' takes the top of the range.
@@ -81,8 +74,7 @@ Module Module1
                     Voltages = gdblCmrRngMin
             End Select
         Else
-            Mode = UCase(strMode)
-            Select Case (Mode)
+            Select Case UCase(strMode)
                 Case "MIN"
                     ' MIN raises the camera voltage by the tolerance fraction, MAX lowers it.
                     Voltages = (gdblCmrVlt * (1 + gdblCmrPer))
@@ -95,8 +87,8 @@ Module Module1
         Select Case gboolSelCableType
             Case False
                 Gauge = CInt(gdblCblGg)
-            ' Min is True, so this matches a True cable type and fixes the gauge at 24.
-            Case Min
+            ' Any cable category counts as 24 AWG.
+            Case True
                 Gauge = 24
         End Select
         ' Standard AWG formula giving the wire diameter in mm, e.g. gauge 24 gives about 0.511 mm.
@@ -110,8 +102,6 @@ Module Module1
         Else
             ' Powered baluns with 3 twisted pairs extend the distance by half
             Select Case (gstrProduct)
-                Case "500022 - CCTV Pass-Thru balun (2 Twisted Pairs)"
-                    DistCalcFeet = CDbl(DistCalcFeet)
                 Case "500024 - CCTV Power-Thru balun (3 Twisted Pairs)"
                     DistCalcFeet = DistCalcFeet * 1.5
                 Case "500029 - CCTV Power-Thru balun (3 Twisted Pairs)"
