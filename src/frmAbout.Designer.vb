@@ -56,7 +56,6 @@ Partial Public Class frmAbout
         '
         'cmdOK
         '
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.None
         Me.cmdOK.Location = New System.Drawing.Point(237, 96)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(75, 24)
